@@ -1,0 +1,4 @@
+Partial Public Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+End Class
