@@ -301,4 +301,44 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
         PopolaListeEsami()
 
     End Sub
+
+    Private Sub FrmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PopolaListeEsami()
+    End Sub
+
+    ' The grade as the context menu calls it: 0 Non Superato, 1 Idoneo, 31 30 e Lode.
+    Private Function TestoVoto(ByVal voto As Short) As String
+        If voto = 0 Then
+            Return "Non Superato"
+        ElseIf voto = 1 Then
+            Return "Idoneo"
+        ElseIf voto = 31 Then
+            Return "30 e Lode"
+        End If
+        Return voto
+    End Function
+
+    Private Sub PopolaListeEsami() 'Riempie le liste degli esami dei tre anni
+        Dim DBcmd As OleDbCommand
+        Dim cn As New OleDbConnection()
+        Dim liste() As ListView = {LstEsami1, LstEsami2, LstEsami3}
+
+        cn.ConnectionString = ConnString
+        cn.Open()
+
+        DBcmd = New OleDbCommand("SELECT * FROM Personal ORDER BY ID", cn)
+        Dim dr As OleDbDataReader = DBcmd.ExecuteReader()
+        Dim item As ListViewItem
+
+        Do While dr.Read()
+            If dr("Anno") >= 1 And dr("Anno") <= 3 Then
+                item = New ListViewItem(New String() {dr("Esame"), TestoVoto(dr("Voto")), dr("Crediti")})
+                item.Tag = dr("ID")
+                liste(dr("Anno") - 1).Items.Add(item)
+            End If
+        Loop
+        dr.Close()
+        DBcmd.Dispose()
+        cn.Close()
+    End Sub
 End Class
