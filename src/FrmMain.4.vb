@@ -189,7 +189,21 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
 
     End Sub
 
-    Private Sub LstEsami1_BeforeLabelEdit1(ByVal sender As Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) Handles LstEsami1.BeforeLabelEdit
+    Private Sub LstEsami1_BeforeLabelEdit1(ByVal sender As Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) Handles LstEsami1.BeforeLabelEdit, LstEsami2.BeforeLabelEdit, LstEsami3.BeforeLabelEdit
+        LabelEd = sender.Items(e.Item).Text
+    End Sub
+
+    Private Sub LstEsami_AfterLabelEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) Handles LstEsami1.AfterLabelEdit, LstEsami2.AfterLabelEdit, LstEsami3.AfterLabelEdit
+        ' Label is Nothing when the edit was cancelled.
+        If e.Label Is Nothing Then
+            Exit Sub
+        ElseIf e.Label = "" Then
+            e.CancelEdit = True
+            Exit Sub
+        ElseIf e.Label = LabelEd Then
+            Exit Sub
+        End If
+        EseguiSuPersonal("UPDATE Personal SET Esame=? WHERE ID=?", e.Label, sender.Items(e.Item).Tag)
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
@@ -340,5 +354,85 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
         dr.Close()
         DBcmd.Dispose()
         cn.Close()
+    End Sub
+
+    ' Runs one command on Personal, the values bound in the order of the ? markers.
+    Private Sub EseguiSuPersonal(ByVal query As String, ByVal ParamArray valori() As Object)
+        Dim cn As New OleDbConnection()
+        cn.ConnectionString = ConnString
+        cn.Open()
+        Dim DBcmd As New OleDbCommand(query, cn)
+        For Each valore As Object In valori
+            DBcmd.Parameters.AddWithValue("?", valore)
+        Next
+        DBcmd.ExecuteNonQuery()
+        DBcmd.Dispose()
+        cn.Close()
+    End Sub
+
+    ' The year list on show in Carriera (Anno 1°, 2° or 3°), on which the context menu works.
+    Private Function ListaEsami() As ListView
+        Return New ListView() {LstEsami1, LstEsami2, LstEsami3}(TCCarriera.SelectedIndex)
+    End Function
+
+    Private Sub ContextMenu1_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextMenu1.Popup
+        Dim selezionato As Boolean = ListaEsami().SelectedItems.Count > 0
+        MenuItem1.Enabled = selezionato
+        MenuItem7.Enabled = selezionato
+        MIDelEsame.Enabled = selezionato
+    End Sub
+
+    Private Sub MIVoto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MINonSup.Click, MIIdoneo.Click, MI18.Click, MI19.Click, MI20.Click, MI21.Click, MI22.Click, MI23.Click, MI24.Click, MI25.Click, MI26.Click, MI27.Click, MI28.Click, MI29.Click, MI30.Click, MI30eLode.Click
+        Dim voto As Short
+        If sender Is MINonSup Then
+            voto = 0
+        ElseIf sender Is MIIdoneo Then
+            voto = 1
+        ElseIf sender Is MI30eLode Then
+            voto = 31
+        Else
+            voto = CShort(sender.Text)
+        End If
+        Dim item As ListViewItem = ListaEsami().SelectedItems(0)
+        EseguiSuPersonal("UPDATE Personal SET Voto=? WHERE ID=?", voto, item.Tag)
+        item.SubItems(1).Text = sender.Text
+    End Sub
+
+    Private Sub MICred_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MICred3.Click, MICred6.Click, MICred9.Click, MICred12.Click, MICred15.Click
+        Dim item As ListViewItem = ListaEsami().SelectedItems(0)
+        EseguiSuPersonal("UPDATE Personal SET Crediti=? WHERE ID=?", CShort(sender.Text), item.Tag)
+        item.SubItems(2).Text = sender.Text
+    End Sub
+
+    Private Sub MIDelEsame_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MIDelEsame.Click
+        Dim item As ListViewItem = ListaEsami().SelectedItems(0)
+        EseguiSuPersonal("DELETE FROM Personal WHERE ID=?", item.Tag)
+        item.Remove()
+    End Sub
+
+    Private Sub MIAddEsame_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MIAddEsame.Click
+        Dim nome As String = InputBox("Nome del nuovo esame:", "Aggiungi Nuovo Esame")
+        ' Cancel gives an empty name too.
+        If nome = "" Then
+            Exit Sub
+        End If
+
+        Dim cn As New OleDbConnection()
+        cn.ConnectionString = ConnString
+        cn.Open()
+        Dim DBcmd As New OleDbCommand("SELECT MAX(ID) AS MaxID FROM Personal", cn)
+        Dim dr As OleDbDataReader = DBcmd.ExecuteReader()
+        Dim id As Integer = 1
+        If dr.Read() AndAlso Not IsDBNull(dr("MaxID")) Then
+            id = dr("MaxID") + 1
+        End If
+        dr.Close()
+        DBcmd.Dispose()
+        cn.Close()
+
+        EseguiSuPersonal("INSERT INTO Personal VALUES (?, ?, 0, 0, ?)", id, nome, TCCarriera.SelectedIndex + 1)
+        Dim item As New ListViewItem(New String() {nome, TestoVoto(0), 0})
+        item.Tag = id
+        ListaEsami().Items.Add(item)
     End Sub
 End Class
