@@ -332,6 +332,13 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
         Return voto
     End Function
 
+    ' An exam of Personal as a list shows it: Esame, Voto, Crediti, and its ID as Tag.
+    Private Function ItemEsame(ByVal dr As OleDbDataReader) As ListViewItem
+        Dim item As New ListViewItem(New String() {dr("Esame"), TestoVoto(dr("Voto")), dr("Crediti")})
+        item.Tag = dr("ID")
+        Return item
+    End Function
+
     Private Sub PopolaListeEsami() 'Riempie le liste degli esami dei tre anni
         Dim DBcmd As OleDbCommand
         Dim cn As New OleDbConnection()
@@ -342,13 +349,10 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
 
         DBcmd = New OleDbCommand("SELECT * FROM Personal ORDER BY ID", cn)
         Dim dr As OleDbDataReader = DBcmd.ExecuteReader()
-        Dim item As ListViewItem
 
         Do While dr.Read()
             If dr("Anno") >= 1 And dr("Anno") <= 3 Then
-                item = New ListViewItem(New String() {dr("Esame"), TestoVoto(dr("Voto")), dr("Crediti")})
-                item.Tag = dr("ID")
-                liste(dr("Anno") - 1).Items.Add(item)
+                liste(dr("Anno") - 1).Items.Add(ItemEsame(dr))
             End If
         Loop
         dr.Close()
@@ -434,5 +438,97 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
         Dim item As New ListViewItem(New String() {nome, TestoVoto(0), 0})
         item.Tag = id
         ListaEsami().Items.Add(item)
+    End Sub
+
+    Private Sub PictureBox2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
+        LinkSito_LinkClicked(sender, Nothing)
+    End Sub
+
+    Private Sub TCMain_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TCMain.SelectedIndexChanged
+        If TCMain.SelectedTab Is TPStat Then
+            CalcoloStatistiche()
+        ElseIf TCMain.SelectedTab Is TPLaurea Then
+            PopolaListaLaurea()
+        End If
+    End Sub
+
+    Private Sub CalcoloStatistiche()
+        Dim DBcmd As OleDbCommand
+        Dim cn As New OleDbConnection()
+        Dim NumEsami As Short = 0
+        Dim Crediti As Short = 0
+        Dim NumVoti As Short = 0
+        Dim CreditiVoti As Short = 0
+        Dim SommaVoti As Double = 0
+        Dim SommaPesata As Double = 0
+        Dim MediaNorm As Double = 0
+        Dim MediaPond As Double = 0
+        Dim voto As Short
+
+        cn.ConnectionString = ConnString
+        cn.Open()
+
+        ' Idoneo (1) counts as passed, but only grades above 1 enter the means, as in CalcoloM.
+        DBcmd = New OleDbCommand("SELECT * FROM Personal WHERE Voto >= 1", cn)
+        Dim dr As OleDbDataReader = DBcmd.ExecuteReader()
+
+        Do While dr.Read()
+            NumEsami = NumEsami + 1
+            Crediti = Crediti + dr("Crediti")
+            If dr("Voto") > 1 Then
+                voto = dr("Voto")
+                ' A 31 (honours) counts as 30.
+                If voto = 31 Then
+                    voto = 30
+                End If
+                NumVoti = NumVoti + 1
+                SommaVoti = SommaVoti + voto
+                SommaPesata = SommaPesata + voto * dr("Crediti")
+                CreditiVoti = CreditiVoti + dr("Crediti")
+            End If
+        Loop
+        dr.Close()
+        DBcmd.Dispose()
+        cn.Close()
+
+        If NumVoti > 0 Then
+            MediaNorm = SommaVoti / NumVoti
+        End If
+        If CreditiVoti > 0 Then
+            MediaPond = SommaPesata / CreditiVoti
+        End If
+
+        LblNumEsamiSup.Text = NumEsami
+        LblCreditiRag.Text = Crediti
+        LblMediaNorm.Text = Format(MediaNorm, "##0.000")
+        LblMediaPond30.Text = Format(MediaPond, "##0.000")
+        LblMediaPond110.Text = Format(CalcoloM(New DataTable), "##0.000")
+        LblCoeffMerito.Text = Format(Crediti * MediaPond / 30, "##0.000")
+    End Sub
+
+    ' Lists the graded exams for the degree mark; the exclusions start empty, as in New().
+    Private Sub PopolaListaLaurea()
+        Dim DBcmd As OleDbCommand
+        Dim cn As New OleDbConnection()
+
+        LstEsamiLaurea.Items.Clear()
+        tableelim.Rows.Clear()
+        CredDaElim = 0
+        LblCredElim.Text = CredDaElim
+
+        cn.ConnectionString = ConnString
+        cn.Open()
+
+        DBcmd = New OleDbCommand("SELECT * FROM Personal WHERE Voto > 1 ORDER BY ID", cn)
+        Dim dr As OleDbDataReader = DBcmd.ExecuteReader()
+
+        Do While dr.Read()
+            LstEsamiLaurea.Items.Add(ItemEsame(dr))
+        Loop
+        dr.Close()
+        DBcmd.Dispose()
+        cn.Close()
+
+        LblFattoreM.Text = Format(CalcoloM(tableelim), "##0.000")
     End Sub
 End Class
