@@ -332,17 +332,21 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
         Return voto
     End Function
 
-    ' An exam of Personal as a list shows it: Esame, Voto, Crediti, and its ID as Tag.
-    Private Function ItemEsame(ByVal dr As OleDbDataReader) As ListViewItem
-        Dim item As New ListViewItem(New String() {dr("Esame"), TestoVoto(dr("Voto")), dr("Crediti")})
-        item.Tag = dr("ID")
+    ' An exam as a list shows it: Esame, Voto, Crediti, and its ID in Personal as Tag.
+    Private Function ItemEsame(ByVal esame As String, ByVal voto As Short, ByVal crediti As Short, ByVal id As Object) As ListViewItem
+        Dim item As New ListViewItem(New String() {esame, TestoVoto(voto), crediti})
+        item.Tag = id
         Return item
+    End Function
+
+    ' The list of year 1, 2 or 3 in Carriera.
+    Private Function ListaAnno(ByVal anno As Short) As ListView
+        Return New ListView() {LstEsami1, LstEsami2, LstEsami3}(anno - 1)
     End Function
 
     Private Sub PopolaListeEsami() 'Riempie le liste degli esami dei tre anni
         Dim DBcmd As OleDbCommand
         Dim cn As New OleDbConnection()
-        Dim liste() As ListView = {LstEsami1, LstEsami2, LstEsami3}
 
         cn.ConnectionString = ConnString
         cn.Open()
@@ -352,7 +356,7 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
 
         Do While dr.Read()
             If dr("Anno") >= 1 And dr("Anno") <= 3 Then
-                liste(dr("Anno") - 1).Items.Add(ItemEsame(dr))
+                ListaAnno(dr("Anno")).Items.Add(ItemEsame(dr("Esame"), dr("Voto"), dr("Crediti"), dr("ID")))
             End If
         Loop
         dr.Close()
@@ -376,7 +380,7 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
 
     ' The year list on show in Carriera (Anno 1°, 2° or 3°), on which the context menu works.
     Private Function ListaEsami() As ListView
-        Return New ListView() {LstEsami1, LstEsami2, LstEsami3}(TCCarriera.SelectedIndex)
+        Return ListaAnno(TCCarriera.SelectedIndex + 1)
     End Function
 
     Private Sub ContextMenu1_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextMenu1.Popup
@@ -435,9 +439,7 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
         cn.Close()
 
         EseguiSuPersonal("INSERT INTO Personal VALUES (?, ?, 0, 0, ?)", id, nome, TCCarriera.SelectedIndex + 1)
-        Dim item As New ListViewItem(New String() {nome, TestoVoto(0), 0})
-        item.Tag = id
-        ListaEsami().Items.Add(item)
+        ListaEsami().Items.Add(ItemEsame(nome, 0, 0, id))
     End Sub
 
     Private Sub PictureBox2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
@@ -523,7 +525,7 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
         Dim dr As OleDbDataReader = DBcmd.ExecuteReader()
 
         Do While dr.Read()
-            LstEsamiLaurea.Items.Add(ItemEsame(dr))
+            LstEsamiLaurea.Items.Add(ItemEsame(dr("Esame"), dr("Voto"), dr("Crediti"), dr("ID")))
         Loop
         dr.Close()
         DBcmd.Dispose()
