@@ -147,7 +147,7 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
         End If
         Dim testo As String
         testo = CmbCdL.SelectedItem
-        ' Any other text leaves NewCdL at 0, and ModificaCdL still runs with it.
+        ' With no course picked nothing changes: ModificaCdL would delete every exam.
         If testo = "Ing. Informatica" Then
             NewCdL = 1
         ElseIf testo = "Ing. Elettronica" Then
@@ -159,6 +159,8 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
         ElseIf testo = "Ing. Elettrica" Then
             NewCdL = 5
             MsgBox("Attenzione! Per il C.d.L. in Ing. Elettrica sarà necessario aggiungere gli esami del terzo anno che caratterizzano il proprio curriculum!", MsgBoxStyle.Information)
+        Else
+            Exit Sub
         End If
         ModificaCdL(NewCdL)
 
