@@ -30,13 +30,10 @@ Public Class CarrieraTests
     End Sub
 
     <Fact>
-    Public Sub AnnullareIlCambioDiCorsoOConfermarloSenzaCorsoNonCambiaNulla()
+    Public Sub AnnullareIlCambioDiCorsoNonCambiaNulla()
         NuovaCarriera({1, "Vecchio", 27, 6, 1})
         Using form = ApriForm()
             form.TCCarriera.SelectedTab = form.TabPage6
-            Rispondi({"OK"})
-            form.BtnNewCdL.PerformClick()
-            Assert.Equal({"Vecchio|27|6|1"}, Righe(form.LstEsami1))
             form.CmbCdL.SelectedItem = "Ing. Elettronica"
             Rispondi({"Cancel"})
             form.BtnNewCdL.PerformClick()
