@@ -133,14 +133,12 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
 
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkEmail.LinkClicked
-        Dim prc As New Process
+    Private Sub LinkEmail_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkEmail.LinkClicked
         Process.Start("mailto:info@esami.example")
     End Sub
 
     Private Sub BtnNewCdL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNewCdL.Click
         Dim NewCdL As Short
-        Dim cn As New OleDbConnection()
         Dim result As MsgBoxResult = MsgBox("Confermare il cambio del Corso di Laurea?", MsgBoxStyle.OkCancel Or MsgBoxStyle.Information, "Attenzione!")
         If result = MsgBoxResult.Cancel Then
             Exit Sub
@@ -191,7 +189,7 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
 
     End Sub
 
-    Private Sub LstEsami1_BeforeLabelEdit1(ByVal sender As Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) Handles LstEsami1.BeforeLabelEdit, LstEsami2.BeforeLabelEdit, LstEsami3.BeforeLabelEdit
+    Private Sub LstEsami_BeforeLabelEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) Handles LstEsami1.BeforeLabelEdit, LstEsami2.BeforeLabelEdit, LstEsami3.BeforeLabelEdit
         LabelEd = sender.Items(e.Item).Text
     End Sub
 
@@ -213,7 +211,6 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
     End Sub
 
     Private Sub LinkSito_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkSito.LinkClicked
-        Dim prc As New Process
         Process.Start("http://www.esami.example/")
     End Sub
 
