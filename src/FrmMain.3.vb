@@ -21,7 +21,7 @@ Partial Public Class FrmMain
         Me.ColumnHeader8 = New System.Windows.Forms.ColumnHeader
         Me.ColumnHeader9 = New System.Windows.Forms.ColumnHeader
         Me.ContextMenu1 = New System.Windows.Forms.ContextMenu
-        Me.MenuItem1 = New System.Windows.Forms.MenuItem
+        Me.MIVoto = New System.Windows.Forms.MenuItem
         Me.MINonSup = New System.Windows.Forms.MenuItem
         Me.MenuItem9 = New System.Windows.Forms.MenuItem
         Me.MIIdoneo = New System.Windows.Forms.MenuItem
@@ -40,7 +40,7 @@ Partial Public Class FrmMain
         Me.MI29 = New System.Windows.Forms.MenuItem
         Me.MI30 = New System.Windows.Forms.MenuItem
         Me.MI30eLode = New System.Windows.Forms.MenuItem
-        Me.MenuItem7 = New System.Windows.Forms.MenuItem
+        Me.MICrediti = New System.Windows.Forms.MenuItem
         Me.MICred3 = New System.Windows.Forms.MenuItem
         Me.MICred6 = New System.Windows.Forms.MenuItem
         Me.MICred9 = New System.Windows.Forms.MenuItem
@@ -238,13 +238,13 @@ Partial Public Class FrmMain
         '
         'ContextMenu1
         '
-        Me.ContextMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem1, Me.MenuItem7, Me.MIDelEsame, Me.MIAddEsame})
+        Me.ContextMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MIVoto, Me.MICrediti, Me.MIDelEsame, Me.MIAddEsame})
         '
-        'MenuItem1
+        'MIVoto
         '
-        Me.MenuItem1.Index = 0
-        Me.MenuItem1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MINonSup, Me.MenuItem9, Me.MIIdoneo, Me.MenuItem10, Me.MI18, Me.MI19, Me.MI20, Me.MI21, Me.MI22, Me.MI23, Me.MI24, Me.MI25, Me.MI26, Me.MI27, Me.MI28, Me.MI29, Me.MI30, Me.MI30eLode})
-        Me.MenuItem1.Text = "Voto:"
+        Me.MIVoto.Index = 0
+        Me.MIVoto.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MINonSup, Me.MenuItem9, Me.MIIdoneo, Me.MenuItem10, Me.MI18, Me.MI19, Me.MI20, Me.MI21, Me.MI22, Me.MI23, Me.MI24, Me.MI25, Me.MI26, Me.MI27, Me.MI28, Me.MI29, Me.MI30, Me.MI30eLode})
+        Me.MIVoto.Text = "Voto:"
         '
         'MINonSup
         '
@@ -336,11 +336,11 @@ Partial Public Class FrmMain
         Me.MI30eLode.Index = 17
         Me.MI30eLode.Text = "30 e Lode"
         '
-        'MenuItem7
+        'MICrediti
         '
-        Me.MenuItem7.Index = 1
-        Me.MenuItem7.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MICred3, Me.MICred6, Me.MICred9, Me.MICred12, Me.MICred15})
-        Me.MenuItem7.Text = "Cambia Crediti"
+        Me.MICrediti.Index = 1
+        Me.MICrediti.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MICred3, Me.MICred6, Me.MICred9, Me.MICred12, Me.MICred15})
+        Me.MICrediti.Text = "Cambia Crediti"
         '
         'MICred3
         '

@@ -384,8 +384,8 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
 
     Private Sub ContextMenu1_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextMenu1.Popup
         Dim selezionato As Boolean = ListaEsami().SelectedItems.Count > 0
-        MenuItem1.Enabled = selezionato
-        MenuItem7.Enabled = selezionato
+        MIVoto.Enabled = selezionato
+        MICrediti.Enabled = selezionato
         MIDelEsame.Enabled = selezionato
     End Sub
 

@@ -76,10 +76,10 @@ Public Class MenuTests
     Public Sub IlMenuAbilitaVotoCreditiEdEliminaSoloConUnEsameSelezionato()
         Using form = Apri(1, -1)
             Popup(form)
-            Assert.Equal({False, False, False, True}, {form.MenuItem1.Enabled, form.MenuItem7.Enabled, form.MIDelEsame.Enabled, form.MIAddEsame.Enabled})
+            Assert.Equal({False, False, False, True}, {form.MIVoto.Enabled, form.MICrediti.Enabled, form.MIDelEsame.Enabled, form.MIAddEsame.Enabled})
             form.LstEsami1.Items(0).Selected = True
             Popup(form)
-            Assert.Equal({True, True, True, True}, {form.MenuItem1.Enabled, form.MenuItem7.Enabled, form.MIDelEsame.Enabled, form.MIAddEsame.Enabled})
+            Assert.Equal({True, True, True, True}, {form.MIVoto.Enabled, form.MICrediti.Enabled, form.MIDelEsame.Enabled, form.MIAddEsame.Enabled})
         End Using
     End Sub
 
