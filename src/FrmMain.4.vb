@@ -20,7 +20,7 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
         DBcmd = New OleDbCommand("SELECT * FROM Personal WHERE Voto > 1", cn)
         Dim dr As OleDbDataReader = DBcmd.ExecuteReader()
         Dim row As DataRow
-        Dim enemme As Double
+        Dim SommaPesata As Double
         Dim trovato As Boolean
         Dim voto As Short
 
@@ -41,7 +41,7 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
             If trovato = False Then
                 ' Each grade is rescaled from 30 to 110 and weighted by credits. For example, a 27
                 ' with 6 credits and a 30 with 9 credits give (99*6 + 110*9) / 15 = 105.6.
-                enemme = enemme + (voto / 30 * 110) * dr("Crediti")
+                SommaPesata = SommaPesata + (voto / 30 * 110) * dr("Crediti")
                 CreditiTotali = CreditiTotali + dr("Crediti")
             End If
         Loop
@@ -52,12 +52,12 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
         If CreditiTotali = 0 Then
             Return 0
         End If
-        Return (enemme / CreditiTotali)
+        Return (SommaPesata / CreditiTotali)
     End Function
 
     Private Sub LstEsamiLaurea_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles LstEsamiLaurea.ItemCheck
 
-        Dim Alfa As Double 'ultimi fattori moltiplicativi della formula
+        Dim somma As Double 'somma degli ultimi fattori moltiplicativi della formula
         Dim Value As Short
 
         ' Value is the excluded-credit total if this exam were also ticked. The cap of 12 is
@@ -80,10 +80,10 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
             LblCredElim.Text = CredDaElim
 
             Try
-                Alfa = CDbl(TxtAlfa.Text) + CDbl(TxtBeta.Text) + CDbl(TxtGamma.Text) + CDbl(TxtDelta.Text)
+                somma = CDbl(TxtAlfa.Text) + CDbl(TxtBeta.Text) + CDbl(TxtGamma.Text) + CDbl(TxtDelta.Text)
                 ' The factors must sum to between 1 and 1.11. The bound and the text boxes are
                 ' both parsed with the current culture, which is why the message asks for a comma.
-                If Alfa < 1 Or Alfa > CDbl("1,11") Then
+                If somma < 1 Or somma > CDbl("1,11") Then
                     MsgBox("Attenzione! Inserire dei valori corretti per i fattori moltiplicativi! Usare la virgola per i valori decimali!", MsgBoxStyle.Exclamation)
                     LblVotoLaurea.Text = "ERRORE"
                     Exit Sub
@@ -112,8 +112,8 @@ Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
                     LblFattoreM.Text = Format(CalcoloM(tableelim), "##0.000")
                     LblCredElim.Text = CredDaElim
                     Try
-                        Alfa = CDbl(TxtAlfa.Text) + CDbl(TxtBeta.Text) + CDbl(TxtGamma.Text) + CDbl(TxtDelta.Text)
-                        If Alfa < 1 Or Alfa > CDbl("1,11") Then
+                        somma = CDbl(TxtAlfa.Text) + CDbl(TxtBeta.Text) + CDbl(TxtGamma.Text) + CDbl(TxtDelta.Text)
+                        If somma < 1 Or somma > CDbl("1,11") Then
                             MsgBox("Attenzione! Inserire dei valori corretti per i fattori moltiplicativi! Usare la virgola per i valori decimali!", MsgBoxStyle.Exclamation)
                             LblVotoLaurea.Text = "ERRORE"
                             Exit Sub
