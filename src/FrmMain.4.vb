@@ -2,10 +2,6 @@ Imports System.Data.OleDb
 
 Partial Public Class FrmMain : Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
-
-#End Region
-
     Private Function CalcoloM(ByVal table As DataTable) As Double 'Calcola M
         Dim DBcmd As OleDbCommand
 
